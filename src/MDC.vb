@@ -9,6 +9,8 @@ Public Class MDC
 
         'saida
         '7
+        valor1 = Math.Abs(valor1)
+        valor2 = Math.Abs(valor2)
         While valor1 <> 0 AndAlso valor2 <> 0
             If valor1 > valor2 Then
                 valor1 = valor1 - valor2
@@ -34,6 +36,8 @@ Public Class MDC
 
         '3
 
+        valor1 = Math.Abs(valor1)
+        valor2 = Math.Abs(valor2)
         While valor1 <> 0 AndAlso valor2 <> 0
             If valor1 > valor2 Then
                 ' Remainder replaces repeated subtraction: 39, 15 gives 9, 6, 3, 0.
@@ -52,7 +56,7 @@ Public Class MDC
     ''' </summary>
     Public Shared Function GetMDCRecursivo(valor1 As Integer, valor2 As Integer) As Integer
         If valor2 = 0 Then
-            Return valor1
+            Return Math.Abs(valor1)
         End If
         ' Swapping puts the remainder second; if valor1 is smaller, the first call only swaps
         ' them.
